@@ -1,0 +1,4 @@
+Partial Class frmKalkulator
+    Inherits System.Windows.Forms.Form
+
+End Class
