@@ -232,7 +232,7 @@ Zaklinowanie:
 
         ' DateSerial drops the time part of the picker value, so the comparison is made by whole
         ' date.
-        If dtpDataAmortyzacjiPodatkowej.Value < DateSerial(Year(dtpDataPrzyjęcia.Value), Month(dtpDataPrzyjęcia.Value), Day(dtpDataPrzyjęcia.Value)) And rdbJednorazowa.Checked = True Then
+        If dtpDataAmortyzacjiPodatkowej.Value < DateSerial(Year(dtpDataPrzyjęcia.Value), Month(dtpDataPrzyjęcia.Value), Microsoft.VisualBasic.DateAndTime.Day(dtpDataPrzyjęcia.Value)) And rdbJednorazowa.Checked = True Then
             dtpDataAmortyzacjiPodatkowej.Value = dtpDataPrzyjęcia.Value
             MsgBox("Data rozpoczęcia amortyzacji jednorazowej nie może być wcześniejsza niż dzień przyjęcia środka trwałego do używania.")
         End If
@@ -246,7 +246,7 @@ Zaklinowanie:
 
     Private Sub rdbJednorazowa_CheckedChanged(sender As Object, e As EventArgs) Handles rdbJednorazowa.CheckedChanged
 
-        If dtpDataAmortyzacjiPodatkowej.Value < DateSerial(Year(dtpDataPrzyjęcia.Value), Month(dtpDataPrzyjęcia.Value), Day(dtpDataPrzyjęcia.Value)) And rdbJednorazowa.Checked = True Then
+        If dtpDataAmortyzacjiPodatkowej.Value < DateSerial(Year(dtpDataPrzyjęcia.Value), Month(dtpDataPrzyjęcia.Value), Microsoft.VisualBasic.DateAndTime.Day(dtpDataPrzyjęcia.Value)) And rdbJednorazowa.Checked = True Then
             dtpDataAmortyzacjiPodatkowej.Value = dtpDataPrzyjęcia.Value
             MsgBox("Data została dostosowana!" & vbCrLf &
                     "Data rozpoczęcia amortyzacji jednorazowej nie może być wcześniejsza niż data przyjęcia do użytkowania środka trwałego.")

@@ -1,4 +1,0 @@
-Partial Class frmKalkulator
-    Inherits System.Windows.Forms.Form
-
-End Class
