@@ -214,7 +214,7 @@ Zaklinowanie:
 
     End Sub
 
-    Private Sub dtpDataPrzyjęcia_TextChanged(sender As Object, e As EventArgs) Handles dtpDataPrzyjęcia.TextChanged
+    Private Sub dtpDataPrzyjęcia_TextChanged(sender As Object, e As EventArgs) Handles dtpDataPrzyjęcia.TextChanged, dtpDataPrzyjęcia.ValueChanged
 
         ' Tax depreciation starts on the first day of the month after acceptance. DateSerial rolls
         ' month 13 over, so 2021-12-15 gives 2022-01-01. Accounting depreciation starts on the
@@ -539,6 +539,52 @@ Zaklinowanie:
         Double.TryParse(txtDotychczasoweUmorzenie.Text, dblDotychczasoweUmorzenie)
         dblDotychczasoweUmorzenie = Math.Round(dblDotychczasoweUmorzenie, 2)
         txtDotychczasoweUmorzenie.Text = dblDotychczasoweUmorzenie.ToString("N2")
+
+    End Sub
+
+    ''' <summary>
+    ''' Splits the chosen entry "SYMBOL - nazwa" into its parts and sets the statutory rate of the group,
+    ''' which the rate handlers then use as the ceiling.
+    ''' </summary>
+    Private Sub cmbGrupaKST_TextChanged(sender As Object, e As EventArgs) Handles cmbGrupaKST.TextChanged, cmbGrupaKST.SelectedIndexChanged
+
+        strLista = cmbGrupaKST.Text
+        intDługośćNumeru = InStr(strLista, " - ") - 1
+
+        strGrupa = Strings.Left(strLista, intDługośćNumeru)
+        strOpis = Mid(strLista, intDługośćNumeru + 4)
+        strPierwszaCyfra = Strings.Left(strGrupa, 1)
+
+        ' Roczne stawki amortyzacji z wykazu stawek (załącznik do ustaw o podatku dochodowym).
+        Select Case strGrupa
+            Case "10", "121"
+                strStawkaPodgrupy = "2,5"
+            Case "11", "122"
+                strStawkaPodgrupy = "1,5"
+            Case "2"
+                strStawkaPodgrupy = "4,5"
+            Case "3"
+                strStawkaPodgrupy = "7"
+            Case "4", "5"
+                strStawkaPodgrupy = "14"
+            Case "491"
+                strStawkaPodgrupy = "30"
+            Case "6"
+                strStawkaPodgrupy = "10"
+            Case Else
+                strStawkaPodgrupy = "20"
+        End Select
+
+        Double.TryParse(strStawkaPodgrupy, dblStawkaAmortyzacjiKontrolna)
+        strGrupaKST = strGrupa
+        txtWybranaGrupaSłownie.Text = strOpis
+
+        If rdbJednorazowa.Checked = False And rdbIndywidualna.Checked = False Then
+            txtStawkaAmortyzacji.Text = strStawkaPodgrupy
+        End If
+
+        ' The 20 000 EUR limit applies only to passenger cars.
+        grpKursyWalut.Enabled = (strGrupa = "741")
 
     End Sub
 

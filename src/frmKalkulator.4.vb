@@ -229,6 +229,10 @@ Partial Public Class frmKalkulator
         End If
     End Sub
 
+    Private Sub txtKursRęczny_TextChanged(sender As Object, e As EventArgs) Handles txtKursRęczny.TextChanged
+        WyliczLimit()
+    End Sub
+
 #End Region
 
 #Region "--Promocja--"
@@ -311,7 +315,7 @@ Partial Public Class frmKalkulator
     ''' replaced by the acceptance date. That assignment raises this event again, and the comparison
     ''' then passes because the date is not earlier.
     ''' </summary>
-    Private Sub dtpDataAmortyzacjiBilansowej_TextChanged(sender As Object, e As EventArgs) Handles dtpDataAmortyzacjiBilansowej.TextChanged
+    Private Sub dtpDataAmortyzacjiBilansowej_TextChanged(sender As Object, e As EventArgs) Handles dtpDataAmortyzacjiBilansowej.TextChanged, dtpDataAmortyzacjiBilansowej.ValueChanged
         If dtpDataAmortyzacjiBilansowej.Value < DateSerial(Year(dtpDataPrzyjęcia.Value), Month(dtpDataPrzyjęcia.Value), Microsoft.VisualBasic.DateAndTime.Day(dtpDataPrzyjęcia.Value)) Then
             dtpDataAmortyzacjiBilansowej.Value = dtpDataPrzyjęcia.Value
             MsgBox("Data rozpoczęcia amortyzacji bilansowej nie może być wcześniejsza niż dzień przyjęcia środka trwałego do używania.")
@@ -488,6 +492,32 @@ Partial Public Class frmKalkulator
             Exit Sub
         Else
 
+        End If
+    End Sub
+
+    Private Sub btnWyznaczStawkęBilansową_Click(sender As Object, e As EventArgs) Handles btnWyznaczStawkęBilansową.Click
+        frmStawkaLiniowej.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Only the degressive and progressive book methods take the multiplier; every other method sets it
+    ''' back to 1,0 and locks it.
+    ''' </summary>
+    Private Sub rdbLiniowaBilansowa_CheckedChanged(sender As Object, e As EventArgs) Handles rdbLiniowaBilansowa.CheckedChanged, rdbDegresywnaBilansowa.CheckedChanged, rdbProgresywnaBilansowa.CheckedChanged, rdbNaturalnaBilansowa.CheckedChanged, rdbJednorazowaBilansowa.CheckedChanged
+        If rdbDegresywnaBilansowa.Checked Or rdbProgresywnaBilansowa.Checked Then
+            nmrWspółczynnikBilansowy.Enabled = True
+        Else
+            nmrWspółczynnikBilansowy.Value = CDec("1,0")
+            nmrWspółczynnikBilansowy.Enabled = False
+        End If
+    End Sub
+
+    Private Sub rdbJednorazowaBilansowa_CheckedChanged(sender As Object, e As EventArgs) Handles rdbJednorazowaBilansowa.CheckedChanged
+        txtStawkaAmortyzacjiBilansowej.Text = "100"
+        txtStawkaAmortyzacjiBilansowej.Enabled = False
+        If rdbJednorazowaBilansowa.Checked = False Then
+            txtStawkaAmortyzacjiBilansowej.Text = ""
+            txtStawkaAmortyzacjiBilansowej.Enabled = True
         End If
     End Sub
 

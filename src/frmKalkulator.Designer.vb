@@ -190,6 +190,7 @@ Partial Class frmKalkulator
         '
         Me.cmbGrupaKST.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbGrupaKST.FormattingEnabled = True
+        Me.cmbGrupaKST.Items.AddRange(New Object() {"10 - Budynki niemieszkalne", "11 - Budynki mieszkalne", "121 - Lokale niemieszkalne", "122 - Lokale mieszkalne", "2 - Obiekty inżynierii lądowej i wodnej", "3 - Kotły i maszyny energetyczne", "4 - Maszyny, urządzenia i aparaty ogólnego zastosowania", "491 - Zespoły komputerowe", "5 - Maszyny, urządzenia i aparaty specjalistyczne", "6 - Urządzenia techniczne", "7 - Środki transportu", "741 - Samochody osobowe", "8 - Narzędzia, przyrządy, ruchomości i wyposażenie"})
         Me.cmbGrupaKST.Location = New System.Drawing.Point(210, 78)
         Me.cmbGrupaKST.Name = "cmbGrupaKST"
         Me.cmbGrupaKST.Size = New System.Drawing.Size(250, 22)
