@@ -59,7 +59,7 @@ Module Okna
     End Sub
 
     ''' <summary>The texts drawn on the schedule row whose first label reads opis ("2024  kwiecień",
-    ''' "Suma:", "RAZEM:"), from left to right; which = 0 is the first such row.</summary>
+    ''' "Suma:", "RAZEM:"), from left to right; który = 0 is the first such row.</summary>
     Public Function Wiersz(opis As String, Optional który As Integer = 0) As String()
         Dim początek As Control = frmKalendarz.Controls.Cast(Of Control)().Where(Function(c) c.Text = opis).OrderBy(Function(c) c.Top).ElementAt(który)
         Return frmKalendarz.Controls.Cast(Of Control)().
