@@ -198,6 +198,7 @@ Partial Public Class frmKalendarz
         Dim plan As New SortedDictionary(Of Integer, Double)
         Dim dblPozostało As Double = Math.Round(dblPodstawa - dblUmorzenie, 2)
         Dim dblRoczna, dblOdpis As Double
+        Dim dblRocznaLiniowa As Double = dblPodstawa * dblStawka / dblMnożnik / 100
         Dim intRok As Integer
         Dim blnLiniowa As Boolean
 
@@ -207,9 +208,9 @@ Partial Public Class frmKalendarz
                 Select Case strMetoda
                     Case "degresywna"
                         dblRoczna = dblPozostało * dblStawka / 100
-                        If blnLiniowa Or dblRoczna < dblPodstawa * dblStawka / dblMnożnik / 100 Then
+                        If blnLiniowa Or dblRoczna < dblRocznaLiniowa Then
                             blnLiniowa = True
-                            dblRoczna = dblPodstawa * dblStawka / dblMnożnik / 100
+                            dblRoczna = dblRocznaLiniowa
                         End If
                     Case "progresywna"
                         dblRoczna = dblPodstawa * dblStawka / dblMnożnik * (dblMnożnik + (intRok - 1) * dblSkokRoczny) / 100
