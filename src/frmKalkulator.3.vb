@@ -178,13 +178,13 @@ Zaklinowanie:
 
     Function WyliczLimit()
 
-        Dim kurs As Double
-        Dim limit As Double
+        Dim kurs As Decimal
+        Dim limit As Decimal
         Dim stringkurs As String
 
-        ' The online state decides the source: the fetched rate when online, the manual field
-        ' otherwise. An empty manual field counts as a zero rate.
-        If My.Computer.Network.IsAvailable Then
+        ' The manual field decides the source: the typed rate while that field is shown, the
+        ' fetched rate otherwise. An empty manual field counts as a zero rate.
+        If Not txtKursRęczny.Visible Then
             stringkurs = txtKurs.Text
         Else
             If txtKursRęczny.Text = "" Then
@@ -193,10 +193,10 @@ Zaklinowanie:
                 stringkurs = txtKursRęczny.Text
             End If
         End If
-        ' Double.TryParse uses the current culture. A failed parse leaves kurs at 0, which gives a
+        ' Decimal.TryParse uses the current culture. A failed parse leaves kurs at 0, which gives a
         ' limit of 0.00.
         stringkurs = Replace(stringkurs, ".", ",") ' Zamiana kropki na przecinek służy unknięciu problemów ze źle rzutowanym kursem jeżeli kropka na jest ustawiona jako separator dziesiętny w systemie windows.
-        Double.TryParse(stringkurs, kurs)
+        Decimal.TryParse(stringkurs, kurs)
         ' The limit is 20 000 EUR at the rate, truncated (not rounded) to grosze. For example,
         ' 4.3215737 gives 86431.474, then Int gives 8643147, so the limit is 86431.47.
         limit = kurs * 20000

@@ -229,7 +229,7 @@ Partial Public Class frmKalkulator
         End If
     End Sub
 
-    Private Sub txtKursRęczny_TextChanged(sender As Object, e As EventArgs) Handles txtKursRęczny.TextChanged
+    Private Sub txtKursRęczny_Leave(sender As Object, e As EventArgs) Handles txtKursRęczny.Leave
         WyliczLimit()
     End Sub
 

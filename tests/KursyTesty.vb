@@ -66,9 +66,8 @@ Public Class KursyTesty
                 Assert.Equal(kurs(1), frmKalkulator.txtTabela.Text)
                 Assert.Equal(kurs(0), frmKalkulator.txtDataTabeli.Text)
                 Assert.Equal(kurs(2), frmKalkulator.txtKurs.Text)
-                Dim limit As Double = Int(20000 * Double.Parse(kurs(2), Globalization.CultureInfo.InvariantCulture) * 100) / 100
-                Assert.Equal(limit.ToString("n2"), frmKalkulator.txtLimit.Text)
-                Assert.Equal((150000 - limit).ToString("n2"), frmKalkulator.txtNKUP.Text)
+                Assert.Equal("84 592,00", frmKalkulator.txtLimit.Text.Replace(ChrW(160), " "))
+                Assert.Equal("65 408,00", frmKalkulator.txtNKUP.Text.Replace(ChrW(160), " "))
             End Sub)
     End Sub
 
@@ -109,6 +108,9 @@ Public Class KursyTesty
                 Assert.Equal("", frmKalkulator.txtTabela.Text)
                 Assert.Equal("", frmKalkulator.txtLimit.Text)
                 Assert.Contains("na dzień, którego jeszcze nie było", Komunikaty.Last())
+                Wpisz(frmKalkulator.txtKursRęczny, "4,2")
+                Assert.Equal("84 000,00", frmKalkulator.txtLimit.Text.Replace(ChrW(160), " "))
+                Assert.Equal("66 000,00", frmKalkulator.txtNKUP.Text.Replace(ChrW(160), " "))
             End Sub)
     End Sub
 
