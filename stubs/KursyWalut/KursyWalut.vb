@@ -13,7 +13,8 @@ Module KursyWalut
     Sub Main(args As String())
         Dim kursy As New Dictionary(Of String, String())
         For Each linia As String In File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "kursy.csv"))
-            If linia <> "" And Not linia.StartsWith("#") Then kursy(linia.Split(";"c)(0)) = linia.Split(";"c)
+            Dim pola As String() = linia.Split(";"c)
+            If linia <> "" And Not linia.StartsWith("#") Then kursy(pola(0)) = pola
         Next
 
         Dim serwer As New TcpListener(IPAddress.Loopback, Integer.Parse(args(0)))
