@@ -7,8 +7,8 @@ Partial Public Class frmKalkulator
     Private Sub btnAmortyzacja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAmortyzacja.Click
 
         ' The tax value and rate are required only when book depreciation is not calculated
-        ' separately.
-        If chbOddzielnaAmortyzacjaBilansowa.Checked = False Then     ' Sprawdzanie prawidłowości wprowadzonych danych niezbędnych do obliczenia kalendarza amortyzacji podatkowej
+        ' separately. With it, they are read and checked here once both are filled in.
+        If chbOddzielnaAmortyzacjaBilansowa.Checked = False Or (txtWartośćŚrodka.Text <> "" And txtStawkaAmortyzacji.Text <> "") Then     ' Sprawdzanie prawidłowości wprowadzonych danych niezbędnych do obliczenia kalendarza amortyzacji podatkowej
 
             ' Only an empty string counts as missing; blank spaces fail to parse and are caught by
             ' the range check.

@@ -178,6 +178,30 @@ Public Class KalendarzTesty
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub OddzielnaBilansowaCzytaIKontrolujeWypełnionePolaPodatkowe()
+        NaNowymWątku(
+            Sub()
+                frmKalkulator.Show()
+                Wpisz(frmKalkulator.txtWartośćŚrodka, "10000")
+                Kliknij(frmKalkulator.rdbDegresywna)
+                frmKalkulator.nmrWspółczynnik.Value = 2D
+                Wpisz(frmKalkulator.txtStawkaAmortyzacji, "20")
+                Kliknij(frmKalkulator.chbOddzielnaAmortyzacjaBilansowa)
+                Wpisz(frmKalkulator.txtStawkaAmortyzacjiBilansowej, "20")
+                For wyliczenie As Integer = 1 To 2
+                    frmKalkulator.btnAmortyzacja.PerformClick()
+                    Assert.Equal("40,00", frmKalendarz.txtStawkaPodatkowa.Text)
+                    frmKalendarz.btnPowrót.PerformClick()
+                Next
+
+                Wpisz(frmKalkulator.txtWartośćŚrodka, "500")
+                frmKalkulator.btnAmortyzacja.PerformClick()
+                Assert.Contains("Wartość początkowa środka trwałego musi", Komunikaty.Last())
+                Assert.False(frmKalendarz.Visible)
+            End Sub)
+    End Sub
+
     ''' <summary>Group separators as a plain space, whichever space the culture uses.</summary>
     Private Shared Function Bez(wiersz As String()) As String()
         Return wiersz.Select(Function(t) t.Replace(ChrW(160), " ")).ToArray()
