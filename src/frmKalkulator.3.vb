@@ -416,12 +416,11 @@ Zaklinowanie:
             Double.TryParse(txtWartośćŚrodka.Text, dblWartośćŚrodka)
         End If
 
-        ' Above 3500 the one-off method is not allowed. Checking rdbLiniowa also runs its handler,
-        ' which adjusts the start date and resets the coefficient.
+        ' Above 3500 the one-off method is not allowed. Where it was chosen, checking rdbLiniowa
+        ' replaces it and runs its handler, which adjusts the start date and resets the coefficient.
         If dblWartośćŚrodka > 3500 Then
             rdbJednorazowa.Enabled = False
-            rdbJednorazowa.Checked = False
-            rdbLiniowa.Checked = True
+            If rdbJednorazowa.Checked Then rdbLiniowa.Checked = True
         Else
             rdbJednorazowa.Enabled = True
         End If

@@ -276,6 +276,9 @@ Partial Public Class frmKalkulator
                 txtWartośćŚrodkaBilansowa.Text = txtWartośćŚrodka.Text
             End If
         Else
+            ' The book method goes back to linear first: leaving one-off re-enables the rate box,
+            ' which the lines below then disable.
+            rdbLiniowaBilansowa.Checked = True
             dtpDataAmortyzacjiBilansowej.Enabled = False
             txtWartośćŚrodkaBilansowa.Enabled = False
             txtWartośćNieamortyzowanaBilansowa.Enabled = False
@@ -306,7 +309,6 @@ Partial Public Class frmKalkulator
             txtStawkaAmortyzacjiBilansowej.Text = ""
             txtWartośćNieamortyzowanaBilansowa.Text = ""
             txtWartośćŚrodkaBilansowa.Text = ""
-            rdbLiniowa.Checked = True
         End If
     End Sub
 

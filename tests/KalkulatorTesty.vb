@@ -62,6 +62,13 @@ Public Class KalkulatorTesty
                 Assert.True(k.txtStawkaAmortyzacjiBilansowej.Enabled)
                 Assert.Equal(1D, k.nmrWspółczynnikBilansowy.Value)
                 Assert.False(k.nmrWspółczynnikBilansowy.Enabled)
+
+                Kliknij(k.rdbDegresywna)
+                Kliknij(k.rdbJednorazowaBilansowa)
+                Kliknij(k.chbOddzielnaAmortyzacjaBilansowa)
+                Assert.True(k.rdbDegresywna.Checked)
+                Assert.True(k.rdbLiniowaBilansowa.Checked)
+                Assert.False(k.txtStawkaAmortyzacjiBilansowej.Enabled)
             End Sub)
     End Sub
 
@@ -71,8 +78,10 @@ Public Class KalkulatorTesty
             Sub()
                 frmKalkulator.Show()
                 Dim k = frmKalkulator
+                Kliknij(k.rdbDegresywna)
                 Wpisz(k.txtWartośćŚrodka, "5000")
                 Assert.False(k.rdbJednorazowa.Enabled)
+                Assert.True(k.rdbDegresywna.Checked)
 
                 k.btnAmortyzacja.PerformClick()
                 Assert.StartsWith("W celu wyznaczenia kalendarza", Komunikaty.Last())
