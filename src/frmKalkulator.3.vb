@@ -107,10 +107,10 @@ Partial Public Class frmKalkulator
 
             strPobieranaData = intRok & "-" & strMiesiąc & "-" & strDzień
 
-            ' Any failure in either load jumps to Zaklinowanie, which moves the acceptance date
-            ' back one day and uses Resume to rerun the failed load with the new date. Days with
-            ' no published table, such as weekends and holidays, are skipped this way. There is no
-            ' cap on attempts: every error moves the date back one more day.
+            ' Any failure in either load jumps to Zaklinowanie. A day with no published table,
+            ' such as a weekend or holiday, is answered with 404: the acceptance date moves back
+            ' one day and Resume reruns the failed load with the new date. Any other failure ends
+            ' the fetch with manual entry.
             On Error GoTo Zaklinowanie
 
             If rdbKursŚredni.Checked Then
@@ -136,6 +136,12 @@ Partial Public Class frmKalkulator
             Exit Function
 
 Zaklinowanie:
+
+            Dim odpowiedź As System.Net.HttpWebResponse = TryCast(TryCast(Err.GetException(), System.Net.WebException)?.Response, System.Net.HttpWebResponse)
+            If odpowiedź Is Nothing OrElse odpowiedź.StatusCode <> System.Net.HttpStatusCode.NotFound Then
+                dtpDataPrzyjęcia.Value = dtaData
+                GoTo KursRęczny
+            End If
 
             dtpDataPrzyjęcia.Value = dtpDataPrzyjęcia.Value.AddDays(-1)
 
@@ -163,8 +169,9 @@ Zaklinowanie:
 
         End If
 
-        ' Reached only when no network is available, because the online branch always leaves
-        ' through an Exit Function or through Resume.
+        ' Reached when no network is available, or from Zaklinowanie when the rate service fails
+        ' for another reason than a day without a table.
+KursRęczny:
         MsgBox("Brak połączenia z internetem! Kurs waluty nie mógł zostać pobrany automatycznie!" & vbCrLf & vbCrLf &
                "W polu oznaczonym zielonym kolorem wprowadź ręcznie kurs średni NBP lub kurs sprzedaży NBP dla waluty EUR z dnia przyjęcia samochodu osobowego do używania!")
         lblWprowadźKurs.Visible = True

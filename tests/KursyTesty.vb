@@ -97,6 +97,24 @@ Public Class KursyTesty
     End Sub
 
     <Fact>
+    Public Sub NiedostępnySerwisKursówDajePoleKursuRęcznegoBezCofaniaDaty()
+        NaNowymWątku(
+            Sub()
+                Samochód(New Date(2026, 11, 3))
+                Dim pośrednik As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+                Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:1")
+                Try
+                    Kliknij(frmKalkulator.rdbKursŚredni)
+                Finally
+                    Net.WebRequest.DefaultWebProxy = pośrednik
+                End Try
+                Assert.StartsWith("Brak połączenia z internetem!", Komunikaty.Last())
+                Assert.True(frmKalkulator.txtKursRęczny.Visible)
+                Assert.Equal(New Date(2026, 11, 3), frmKalkulator.dtpDataPrzyjęcia.Value.Date)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DataPrzyszłaPokazujePoleKursuRęcznego()
         NaNowymWątku(
             Sub()
