@@ -265,7 +265,7 @@ KursRęczny:
         txtStawkaAmortyzacji.Enabled = False
         ' The string converts to Decimal using the current culture, which relies on comma being
         ' the decimal separator.
-        nmrWspółczynnik.Value = "1,0"
+        nmrWspółczynnik.Value = 1D
         nmrWspółczynnik.Enabled = False
 
         If rdbJednorazowa.Checked = False Then
@@ -284,10 +284,10 @@ KursRęczny:
         End If
 
         nmrWspółczynnik.Enabled = True
-        nmrWspółczynnik.Value = "1,0"
+        nmrWspółczynnik.Value = 1D
         ' Sets the coefficient ceiling per method: 2.0 for linear, 3.0 for degressive and 1.0 for
         ' individual.
-        nmrWspółczynnik.Maximum = "2,0"
+        nmrWspółczynnik.Maximum = 2D
 
         ' A chosen KŚT group sets the statutory ceiling for the rate. Writing the ceiling into the
         ' text box fires TextChanged, which parses dblStawkaAmortyzacji again.
@@ -312,8 +312,8 @@ KursRęczny:
         End If
 
         nmrWspółczynnik.Enabled = True
-        nmrWspółczynnik.Value = "1,0"
-        nmrWspółczynnik.Maximum = "3,0"
+        nmrWspółczynnik.Value = 1D
+        nmrWspółczynnik.Maximum = 3D
 
         If strGrupaKST <> "" And rdbDegresywna.Checked Then
 
@@ -336,8 +336,8 @@ KursRęczny:
         End If
 
         nmrWspółczynnik.Enabled = False
-        nmrWspółczynnik.Value = "1,0"
-        nmrWspółczynnik.Maximum = "1,0"
+        nmrWspółczynnik.Value = 1D
+        nmrWspółczynnik.Maximum = 1D
 
         If rdbIndywidualna.Checked Then
             btnWyznaczStawkę.Enabled = True

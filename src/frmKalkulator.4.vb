@@ -291,10 +291,8 @@ Partial Public Class frmKalkulator
             rdbNaturalnaBilansowa.Enabled = False
             rdbJednorazowaBilansowa.Enabled = False
             btnWyznaczStawkęBilansową.Enabled = False
-            ' CDec parses with the current culture, so "1,0" and "0,1" are read as 1.0 and 0.1
-            ' only where the comma is the decimal separator.
-            nmrWspółczynnikBilansowy.Value = CDec("1,0")
-            nmrSkok.Value = CDec("0,1")
+            nmrWspółczynnikBilansowy.Value = 1D
+            nmrSkok.Value = 0.1D
             nmrWspółczynnikBilansowy.Enabled = False
             nmrSkok.Enabled = False
 
@@ -509,7 +507,7 @@ Partial Public Class frmKalkulator
         If rdbDegresywnaBilansowa.Checked Or rdbProgresywnaBilansowa.Checked Then
             nmrWspółczynnikBilansowy.Enabled = True
         Else
-            nmrWspółczynnikBilansowy.Value = CDec("1,0")
+            nmrWspółczynnikBilansowy.Value = 1D
             nmrWspółczynnikBilansowy.Enabled = False
         End If
     End Sub
