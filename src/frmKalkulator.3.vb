@@ -263,8 +263,6 @@ KursRęczny:
         ' is unlocked again below when the option is being cleared.
         txtStawkaAmortyzacji.Text = "100"
         txtStawkaAmortyzacji.Enabled = False
-        ' The string converts to Decimal using the current culture, which relies on comma being
-        ' the decimal separator.
         nmrWspółczynnik.Value = 1D
         nmrWspółczynnik.Enabled = False
 
