@@ -39,15 +39,15 @@ Partial Class frmKalendarz
     End Function
 
     Public Function MalowanieLat()
-        ' x is the shared vertical cursor. Each drawing method that moves it adds its own gap (40
-        ' before a year, 28 per month), so the order of calls fixes the layout.
-        x = x + 40
+        ' intWiersz is the shared vertical cursor. Each drawing method that moves it adds its own gap
+        ' (40 before a year, 28 per month), so the order of calls fixes the layout.
+        intWiersz = intWiersz + 40
         Dim objLabel As New Label
         With objLabel
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa, x)
+            .Location = New Point(KolumnaPoczątkowa, intWiersz)
             .Name = intRokRozpoczęcia.ToString
             .BackColor = Color.Moccasin
             .ForeColor = Color.Black
@@ -61,7 +61,7 @@ Partial Class frmKalendarz
 
     Public Function MalowanieMiesięcy()
 
-        x = x + 28
+        intWiersz = intWiersz + 28
         NazwaMiesiącaSłownie(intMiesiącRozpoczęcia)
 
         Dim objLabel As New Label
@@ -69,7 +69,7 @@ Partial Class frmKalendarz
 
             .backColor = Color.lightgray
             .Size = New Point(110, 18)
-            .Location = New Point(KolumnaPoczątkowa + 30, x)
+            .Location = New Point(KolumnaPoczątkowa + 30, intWiersz)
             .TextAlign = ContentAlignment.MiddleLeft
             .Font = New Font("Times New Roman", 10, FontStyle.regular)
             .Name = intRokRozpoczęcia.ToString + intMiesiącRozpoczęcia.ToString
@@ -83,8 +83,8 @@ Partial Class frmKalendarz
     End Function
 
     ''' <summary>
-    ''' Does not move x, so the total lands on the row of the label drawn last. The columns sit at
-    ''' KolumnaPoczątkowa plus 160, 349, 538 and 727, 189 apart, for tax, deductible, non-deductible
+    ''' Does not move intWiersz, so the total lands on the row of the label drawn last. The columns sit
+    ''' at KolumnaPoczątkowa plus 160, 349, 538 and 727, 189 apart, for tax, deductible, non-deductible
     ''' and book depreciation.
     ''' </summary>
     Public Function MalowanieRazem()
@@ -93,7 +93,7 @@ Partial Class frmKalendarz
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa + 160, x)
+            .Location = New Point(KolumnaPoczątkowa + 160, intWiersz)
             ' Year, total and grand-total labels all share the year as their Name, so they cannot
             ' be told apart by Name.
             .Name = intRokRozpoczęcia.ToString
@@ -113,7 +113,7 @@ Partial Class frmKalendarz
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa + 349, x)
+            .Location = New Point(KolumnaPoczątkowa + 349, intWiersz)
             .Name = intRokRozpoczęcia.ToString
             .BackColor = Color.Moccasin
             .ForeColor = Color.Black
@@ -130,7 +130,7 @@ Partial Class frmKalendarz
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa + 538, x)
+            .Location = New Point(KolumnaPoczątkowa + 538, intWiersz)
             .Name = intRokRozpoczęcia.ToString
             .BackColor = Color.Moccasin
             .ForeColor = Color.Black
@@ -147,27 +147,27 @@ Partial Class frmKalendarz
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa + 727, x)
+            .Location = New Point(KolumnaPoczątkowa + 727, intWiersz)
             .Name = intRokRozpoczęcia.ToString
             .BackColor = Color.Moccasin
             .ForeColor = Color.Black
             .TextAlign = ContentAlignment.MiddleRight
             .Font = New Font("Times New Roman", 10, FontStyle.Bold)
 
-            .Text = dblSuamaAmortyzacjiBilansowejRazem.ToString("n2")
+            .Text = dblSumaAmortyzacjiBilansowejRazem.ToString("n2")
 
         End With
         Me.Controls.Add(objLabel)
     End Function
 
     Public Function MalowanieNazwy()
-        x = x + 40
+        intWiersz = intWiersz + 40
         Dim objLabel As New Label
         With objLabel
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa, x)
+            .Location = New Point(KolumnaPoczątkowa, intWiersz)
             .Name = "Suma"
             .BackColor = Color.Moccasin
             .ForeColor = Color.Black
@@ -178,17 +178,17 @@ Partial Class frmKalendarz
         Me.Controls.Add(objLabel)
     End Function
     ''' <summary>
-    ''' Advances x by 40 and places an empty label there, so the form has a control below the last
-    ''' visible row.
+    ''' Advances intWiersz by 40 and places an empty label there, so the form has a control below the
+    ''' last visible row.
     ''' </summary>
     Public Function Last()
-        x = x + 40
+        intWiersz = intWiersz + 40
         Dim objLabel As New Label
         With objLabel
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa + 160, x)
+            .Location = New Point(KolumnaPoczątkowa + 160, intWiersz)
             .Name = "Last"
             .Text = ""
             .Visible = True
@@ -196,13 +196,13 @@ Partial Class frmKalendarz
         Me.Controls.Add(objLabel)
     End Function
     Public Function MalowanieNazwySumyKońcowej()
-        x = x + 40
+        intWiersz = intWiersz + 40
         Dim objLabel As New Label
         With objLabel
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa, x)
+            .Location = New Point(KolumnaPoczątkowa, intWiersz)
             .Name = "Razem"
             .BackColor = Color.LightBlue
             .ForeColor = Color.Black
@@ -230,7 +230,7 @@ Partial Class frmKalendarz
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa + 160, x)
+            .Location = New Point(KolumnaPoczątkowa + 160, intWiersz)
             .Name = intRokRozpoczęcia.ToString
             .BackColor = Color.LightBlue
             .ForeColor = Color.Black
@@ -251,7 +251,7 @@ Partial Class frmKalendarz
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa + 349, x)
+            .Location = New Point(KolumnaPoczątkowa + 349, intWiersz)
             .Name = intRokRozpoczęcia.ToString
             .BackColor = Color.LightBlue
             .ForeColor = Color.Black
@@ -269,7 +269,7 @@ Partial Class frmKalendarz
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa + 538, x)
+            .Location = New Point(KolumnaPoczątkowa + 538, intWiersz)
             .Name = intRokRozpoczęcia.ToString
             .BackColor = Color.LightBlue
             .ForeColor = Color.Black
@@ -280,14 +280,14 @@ Partial Class frmKalendarz
         End With
         Me.Controls.Add(objLabel3)
 
-        dblSumaPomoc = dblDotychczasoweUmorzenieBilansowe + dblSuamaAmortyzacjiBilansowejRazem
+        dblSumaPomoc = dblDotychczasoweUmorzenieBilansowe + dblSumaAmortyzacjiBilansowejRazem
         dblSumaPomoc = Math.Round(dblSumaPomoc, 2)
         Dim objLabel4 As New Label
         With objLabel4
 
 
             .Size = New Point(110, 20)
-            .Location = New Point(KolumnaPoczątkowa + 727, x)
+            .Location = New Point(KolumnaPoczątkowa + 727, intWiersz)
             .Name = intRokRozpoczęcia.ToString
             .BackColor = Color.LightBlue
             .ForeColor = Color.Black
@@ -300,7 +300,7 @@ Partial Class frmKalendarz
 
     End Function
 
-    Public Function MalowankiGrubychLinii()
+    Public Function MalowanieGrubychLinii()
     End Function
     Public Function MalowanieChudychLinii()
     End Function

@@ -65,7 +65,7 @@ Partial Public Class frmKalendarz
         dblKUP = dblWartośćPodlegającaAmortyzacji - dblNKUP
 
         If frmKalkulator.chbOddzielnaAmortyzacjaBilansowa.Checked Then
-            dblWartośćŚodkaBilansowa = frmKalkulator.dblWartośćŚrodkaBilansowa
+            dblWartośćŚrodkaBilansowa = frmKalkulator.dblWartośćŚrodkaBilansowa
             Double.TryParse(frmKalkulator.txtWartośćNieamortyzowanaBilansowa.Text, dblWartośćNieamortyzowanaBilansowa)
             Double.TryParse(frmKalkulator.txtWartośćRezydualnaBilansowa.Text, dblWartośćRezydualnaBilansowa)
             Double.TryParse(frmKalkulator.txtDotychczasoweUmorzenieBilansowe.Text, dblDotychczasoweUmorzenieBilansowe)
@@ -79,7 +79,7 @@ Partial Public Class frmKalendarz
             If frmKalkulator.rdbProgresywnaBilansowa.Checked Then strMetodaBilansowa = "progresywna"
             If frmKalkulator.rdbJednorazowaBilansowa.Checked Then strMetodaBilansowa = "jednorazowa"
         Else
-            dblWartośćŚodkaBilansowa = dblWartośćŚrodka
+            dblWartośćŚrodkaBilansowa = dblWartośćŚrodka
             dblWartośćNieamortyzowanaBilansowa = dblWartośćNieamortyzowana
             dblDotychczasoweUmorzenieBilansowe = dblDotychczasoweUmorzenie
             dblStawkaAmortyzacjiBilansowej = dblStawkaPodatkowa
@@ -88,7 +88,7 @@ Partial Public Class frmKalendarz
             intMiesiącRozpoczęciaBilansowy = intMiesiącRozpoczęcia
             strMetodaBilansowa = strMetoda
         End If
-        dblWartośćPodlegającaAmortyzacjiBilansowej = dblWartośćŚodkaBilansowa - dblWartośćNieamortyzowanaBilansowa - dblWartośćRezydualnaBilansowa
+        dblWartośćPodlegającaAmortyzacjiBilansowej = dblWartośćŚrodkaBilansowa - dblWartośćNieamortyzowanaBilansowa - dblWartośćRezydualnaBilansowa
 
         'Karta środka trwałego
         txtNazwaŚrodka.Text = frmKalkulator.txtNazwaŚrodka.Text
@@ -106,7 +106,7 @@ Partial Public Class frmKalendarz
         txtDotychczasoweUmorzenie.Text = dblDotychczasoweUmorzenie.ToString("n2")
         txtWartośćPodlegającaAmortyzacji.Text = dblWartośćPodlegającaAmortyzacji.ToString("n2")
         txtKUP.Text = dblKUP.ToString("n2")
-        txtWartośćŚrodkaBilansowa.Text = dblWartośćŚodkaBilansowa.ToString("n2")
+        txtWartośćŚrodkaBilansowa.Text = dblWartośćŚrodkaBilansowa.ToString("n2")
         txtWartośćNieamortyzowanaBilansowa.Text = dblWartośćNieamortyzowanaBilansowa.ToString("n2")
         txtWartośćRezydualnaBilansowa.Text = dblWartośćRezydualnaBilansowa.ToString("n2")
         txtDotychczasoweUmorzenieBilansowe.Text = dblDotychczasoweUmorzenieBilansowe.ToString("n2")
@@ -130,7 +130,7 @@ Partial Public Class frmKalendarz
         ProgressBar1.Maximum = Math.Max(planPodatkowy.Count, 1)
         ProgressBar2.Maximum = Math.Max(planBilansowy.Count, 1)
 
-        x = WierszPoczątkowy
+        intWiersz = WierszPoczątkowy
         For intMiesiąc As Integer = intOd To intDo
             intRokRozpoczęcia = intMiesiąc \ 12
             intMiesiącRozpoczęcia = intMiesiąc Mod 12 + 1
@@ -158,7 +158,7 @@ Partial Public Class frmKalendarz
 
             If planBilansowy.TryGetValue(intMiesiąc, dblAmortyzacjaBilansowaMiesięczna) Then
                 MalowanieKwoty(727, dblAmortyzacjaBilansowaMiesięczna)
-                dblSuamaAmortyzacjiBilansowejRazem = Math.Round(dblSuamaAmortyzacjiBilansowejRazem + dblAmortyzacjaBilansowaMiesięczna, 2)
+                dblSumaAmortyzacjiBilansowejRazem = Math.Round(dblSumaAmortyzacjiBilansowejRazem + dblAmortyzacjaBilansowaMiesięczna, 2)
                 ProgressBar2.Value = ProgressBar2.Value + 1
             End If
 
@@ -170,11 +170,11 @@ Partial Public Class frmKalendarz
                 MalowanieRazemBilansowe()
                 dblSumaAmortyzacjiPodatkowejNarastająco = Math.Round(dblSumaAmortyzacjiPodatkowejNarastająco + dblSumaAmortyzacjiPodatkowejRazem, 2)
                 dblSumaAmortyzacjiKUPNarastająco = Math.Round(dblSumaAmortyzacjiKUPNarastająco + dblSumaAmortyzacjiKUPRazem, 2)
-                dblSumaAmortyzacjiBilansowejNarastającej = Math.Round(dblSumaAmortyzacjiBilansowejNarastającej + dblSuamaAmortyzacjiBilansowejRazem, 2)
+                dblSumaAmortyzacjiBilansowejNarastającej = Math.Round(dblSumaAmortyzacjiBilansowejNarastającej + dblSumaAmortyzacjiBilansowejRazem, 2)
                 dblSumaAmortyzacjiPodatkowejRazem = 0
                 dblSumaAmortyzacjiKUPRazem = 0
                 dblSumaAmortyzacjiNKUPRazem = 0
-                dblSuamaAmortyzacjiBilansowejRazem = 0
+                dblSumaAmortyzacjiBilansowejRazem = 0
             End If
         Next
 
@@ -182,7 +182,7 @@ Partial Public Class frmKalendarz
         dblSumaAmortyzacjiPodatkowejRazem = dblSumaAmortyzacjiPodatkowejNarastająco
         dblSumaAmortyzacjiKUPRazem = dblSumaAmortyzacjiKUPNarastająco
         dblSumaAmortyzacjiNKUPRazem = dblSumaAmortyzacjiPodatkowejNarastająco - dblSumaAmortyzacjiKUPNarastająco
-        dblSuamaAmortyzacjiBilansowejRazem = dblSumaAmortyzacjiBilansowejNarastającej
+        dblSumaAmortyzacjiBilansowejRazem = dblSumaAmortyzacjiBilansowejNarastającej
         MalowanieNazwySumyKońcowej()
         MalowanieSumyKońcowej()
         Last()
@@ -235,7 +235,7 @@ Partial Public Class frmKalendarz
         newLabel = New Label
         With newLabel
             .Size = New Point(110, 18)
-            .Location = New Point(KolumnaPoczątkowa + intKolumna, x)
+            .Location = New Point(KolumnaPoczątkowa + intKolumna, intWiersz)
             .TextAlign = ContentAlignment.MiddleRight
             .Font = New Font("Times New Roman", 10, FontStyle.Regular)
             .Text = dblKwota.ToString("n2")

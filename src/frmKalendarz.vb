@@ -97,7 +97,7 @@ Partial Public Class frmKalendarz
     Dim intLiczbaMiesięcyWRoku As Integer
 
     Dim intRokRozpoczęcia As Integer
-    Dim x As Integer
+    Dim intWiersz As Integer
 
     'Zmienne dla amortyzacji bilansowej
     Dim dblAmortyzacjaBilansowaRoczna As Double
@@ -147,13 +147,13 @@ Partial Public Class frmKalendarz
     Dim dblKUPWUmorzeniu As Double
 
     'Zmienne dla wartości środka bilansowych
-    Dim dblWartośćŚodkaBilansowa As Double
+    Dim dblWartośćŚrodkaBilansowa As Double
     Dim dblWartośćNieamortyzowanaBilansowa As Double
     Dim dblWartośćRezydualnaBilansowa As Double
     Dim dblDotychczasoweUmorzenieBilansowe As Double
     Dim dblWartośćPodlegającaAmortyzacjiBilansowej As Double
     Dim dblStawkaAmortyzacjiBilansowej As Double
-    Dim dblSuamaAmortyzacjiBilansowejRazem As Double
+    Dim dblSumaAmortyzacjiBilansowejRazem As Double
     Dim dblStawkaRocznaBilansowa As Double
     Dim dblWspółczynnikBilansowy As Double
 
