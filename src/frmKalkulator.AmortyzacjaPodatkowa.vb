@@ -235,7 +235,7 @@ KursRęczny:
     ''' Runs when the picker drop-down closes. One-off depreciation may start on the acceptance day;
     ''' every other method may start no earlier than the first of the next month.
     ''' </summary>
-    Private Sub dtpDataAmortyzacjiPodatkowej_TextChanged(sender As Object, e As EventArgs) Handles dtpDataAmortyzacjiPodatkowej.CloseUp
+    Private Sub dtpDataAmortyzacjiPodatkowej_CloseUp(sender As Object, e As EventArgs) Handles dtpDataAmortyzacjiPodatkowej.CloseUp
 
         ' DateSerial drops the time part of the picker value, so the comparison is made by whole
         ' date.
@@ -370,7 +370,7 @@ KursRęczny:
     ''' Handles Click rather than CheckedChanged, so one user choice causes one fetch. A change in
     ''' the checked state alone does not start one.
     ''' </summary>
-    Private Sub rdbKursŚredni_CheckedChanged(sender As Object, e As EventArgs) Handles rdbKursŚredni.Click, rdbKursSprzedaży.Click
+    Private Sub rdbKursŚredni_Click(sender As Object, e As EventArgs) Handles rdbKursŚredni.Click, rdbKursSprzedaży.Click
 
         PobierzKursWaluty()
 
