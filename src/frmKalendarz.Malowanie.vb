@@ -67,11 +67,11 @@ Partial Class frmKalendarz
         Dim objLabel As New Label
         With objLabel
 
-            .backColor = Color.lightgray
+            .BackColor = Color.LightGray
             .Size = New Point(110, 18)
             .Location = New Point(KolumnaPoczątkowa + 30, intWiersz)
             .TextAlign = ContentAlignment.MiddleLeft
-            .Font = New Font("Times New Roman", 10, FontStyle.regular)
+            .Font = New Font("Times New Roman", 10, FontStyle.Regular)
             .Name = intRokRozpoczęcia.ToString + intMiesiącRozpoczęcia.ToString
         End With
 

@@ -85,9 +85,9 @@ Partial Public Class frmKalkulator
             Dim dtaData As Date
             dtaData = dtpDataPrzyjęcia.Value
             Dim intRok, intMiesiąc, intDzień As Integer
-            Int32.TryParse(dtpDataPrzyjęcia.Value.Year, intRok)
-            Int32.TryParse(dtpDataPrzyjęcia.Value.Month, intMiesiąc)
-            Int32.TryParse(dtpDataPrzyjęcia.Value.Day, intDzień)
+            intRok = dtpDataPrzyjęcia.Value.Year
+            intMiesiąc = dtpDataPrzyjęcia.Value.Month
+            intDzień = dtpDataPrzyjęcia.Value.Day
             Dim strMiesiąc, strDzień As String
             Dim strPobieranaData As String
 
@@ -145,9 +145,9 @@ Zaklinowanie:
 
             dtpDataPrzyjęcia.Value = dtpDataPrzyjęcia.Value.AddDays(-1)
 
-            Int32.TryParse(dtpDataPrzyjęcia.Value.Year, intRok)
-            Int32.TryParse(dtpDataPrzyjęcia.Value.Month, intMiesiąc)
-            Int32.TryParse(dtpDataPrzyjęcia.Value.Day, intDzień)
+            intRok = dtpDataPrzyjęcia.Value.Year
+            intMiesiąc = dtpDataPrzyjęcia.Value.Month
+            intDzień = dtpDataPrzyjęcia.Value.Day
 
             If intMiesiąc > 9 Then
                 strMiesiąc = intMiesiąc

@@ -90,7 +90,7 @@ Partial Public Class frmKalkulator
         ' keep the rate as entered.
         If (rdbProgresywnaBilansowa.Checked = True Or rdbDegresywnaBilansowa.Checked = True) And chbOddzielnaAmortyzacjaBilansowa.Checked = True Then     ' Stawka amortyzacji od uwzględnieniem mnożnika dla metod progresywnej i degresywnej wyliczania odpisów amortyzacji bilansowej, a także kontrola prawidłowości kalkulacji
 
-            Double.TryParse(nmrWspółczynnikBilansowy.Value, dblWspółczynnikBilansowy)
+            dblWspółczynnikBilansowy = nmrWspółczynnikBilansowy.Value
 
             ' The book rate is replaced by rate times multiplier, e.g. 20 × 2 = 40, and the range
             ' is checked again on the product, so 60 × 2 = 120 is rejected even though 60 passed
@@ -112,7 +112,7 @@ Partial Public Class frmKalkulator
 
             Dim dblWspółczynnik As Double
 
-            Double.TryParse(nmrWspółczynnik.Value, dblWspółczynnik)
+            dblWspółczynnik = nmrWspółczynnik.Value
 
             ' Linear and individual tax methods are multiplied as well as degressive, e.g. 10 ×
             ' 1,2 = 12; the product must again fall within 1,5 to 100.
