@@ -1,8 +1,3 @@
-''' <summary>
-''' A Module has one copy of each field for the whole process, so there is only one current
-''' selection, and every form that writes these values overwrites the last one. Fields declared with
-''' Dim stay private to this module.
-''' </summary>
 Module Deklaracje
     ''' <summary>
     ''' Zmienne deklarowane na poziomie modułu 

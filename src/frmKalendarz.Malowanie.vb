@@ -2,8 +2,7 @@ Partial Class frmKalendarz
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Sets the strMiesiąc field as well as returning it. With no As clause the function returns
-    ''' Object.
+    ''' Sets the strMiesiąc field as well as returning it.
     ''' </summary>
     Public Function NazwaMiesiącaSłownie(ByVal intMiesiącRozpoczęcia As Integer)
         Select Case intMiesiącRozpoczęcia
@@ -101,7 +100,6 @@ Partial Class frmKalendarz
             .ForeColor = Color.Black
             .TextAlign = ContentAlignment.MiddleRight
             .Font = New Font("Times New Roman", 10, FontStyle.Bold)
-            ' "n2" gives two decimals with group separators in the current culture's format.
             .Text = dblSumaAmortyzacjiPodatkowejRazem.ToString("n2")
 
         End With

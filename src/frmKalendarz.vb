@@ -6,10 +6,6 @@ Partial Public Class frmKalendarz
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets Handles clauses attach to these controls, and assigning a new control to one
-    ''' of the fields moves those handlers to the new instance.
-    ''' </summary>
     Friend WithEvents btnPowrót As System.Windows.Forms.Button
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -75,17 +71,9 @@ Partial Public Class frmKalendarz
 
     'Deklaracja zmiennych
     Public WierszPoczątkowy As Integer = 600
-    ''' <summary>
-    ''' These start positions are Public and can be changed from outside the form before they are
-    ''' used.
-    ''' </summary>
     Public KolumnaPoczątkowa As Integer = 15
     Public dblIlośćLat As Double
 
-    ''' <summary>
-    ''' Integer fields start at 0 and String fields at Nothing until code assigns them, so reading
-    ''' them before the start date is set gives those defaults.
-    ''' </summary>
     Dim intMiesiącRozpoczęcia As Integer
 
     Dim strMiesiąc As String
@@ -160,10 +148,6 @@ Partial Public Class frmKalendarz
 
     Dim dblSkok As Double
 
-    ''' <summary>
-    ''' InitializeComponent has to run before anything else in the constructor, since every control
-    ''' field stays Nothing until it does.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -171,12 +155,7 @@ Partial Public Class frmKalendarz
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally block makes sure the base form is disposed even if disposing the component
-        ' container throws.
         Try
-            ' The components container is Nothing when the designer created no components, and it
-            ' is only touched when disposing is True, because a finalizer call must not reach
-            ' other managed objects.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If

@@ -2,9 +2,6 @@ Imports System.Xml
 Imports System.Xml.Linq
 
 Partial Public Class frmKalkulator
-    ''' <summary>
-    ''' Until assigned, these strings are Nothing and the Double fields below are 0.
-    ''' </summary>
     Public strGrupaKST As String
     Public strStawkaAmortyzacji As String
 
@@ -37,10 +34,6 @@ Partial Public Class frmKalkulator
     Public dblSkok As Double
     Public dblWspółczynnikBilansowy As Double
 
-    ''' <summary>
-    ''' The debugger steps over this constructor. InitializeComponent must run first so the designer
-    ''' controls exist before anything touches them.
-    ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
