@@ -27,16 +27,16 @@ Public Class frmWyznaczStawkę
             ' If the value does not parse, it stays 0 and falls into the 24-month tier.
             Double.TryParse(txtWartość.Text, dWartość)
             If dWartość <= 25000 Then
-                nmrMiesiąc.Minimum = "24"
-                nmrMiesiąc.Value = "24"
+                nmrMiesiąc.Minimum = 24
+                nmrMiesiąc.Value = 24
             ElseIf dWartość <= 50000 Then
-                nmrMiesiąc.Minimum = "36"
-                nmrMiesiąc.Value = "36"
+                nmrMiesiąc.Minimum = 36
+                nmrMiesiąc.Value = 36
 
 
             Else
-                nmrMiesiąc.Minimum = "60"
-                nmrMiesiąc.Value = "60"
+                nmrMiesiąc.Minimum = 60
+                nmrMiesiąc.Value = 60
 
 
             End If
@@ -49,8 +49,8 @@ Public Class frmWyznaczStawkę
         If frmKalkulator.strPierwszaCyfra = "7" Then
             nmrLata.Visible = False
             lblIlośćLat.Visible = False
-            nmrMiesiąc.Minimum = "30"
-            nmrMiesiąc.Value = "30"
+            nmrMiesiąc.Minimum = 30
+            nmrMiesiąc.Value = 30
 
         Else : nmrLata.Visible = True
             lblIlośćLat.Visible = True
@@ -59,13 +59,13 @@ Public Class frmWyznaczStawkę
         If frmKalkulator.strPierwszaCyfra = "1" Or frmKalkulator.strPierwszaCyfra = "2" Then
             nmrLata.Visible = True
             lblIlośćLat.Visible = True
-            nmrLata.Minimum = "10"
-            nmrLata.Value = "10"
-            nmrMiesiąc.Value = "0"
-            nmrMiesiąc.Maximum = "12"
+            nmrLata.Minimum = 10
+            nmrLata.Value = 10
+            nmrMiesiąc.Value = 0
+            nmrMiesiąc.Maximum = 12
 
         Else
-            nmrMiesiąc.Maximum = "120"
+            nmrMiesiąc.Maximum = 120
 
             nmrLata.Visible = False
             lblIlośćLat.Visible = False
